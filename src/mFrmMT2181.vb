@@ -365,7 +365,7 @@ Public Class mFrmMT2181
 
             .CntHP.mcntHP_Init()
             .CntHP.mcntHP_NAME(0) = gHeaderTitle
-            .CntHP.mcntHP_NAME(1) = gstrName
+            .CntHP.mcntHP_NAME(1) = gstrIni名称
             .CntHP.mcntHP_NAME(2) = gstrVER
 
             .CntHP.mcntHP_NAME(3) = "店舗番号:"
