@@ -467,6 +467,7 @@ Public Class mFrmMT2181
             .gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm1_Chk = True                           '対象項目[部門範囲]
             .gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm1_Chk = True                           '月範囲[カレンダー]
             .ShowDialog()
+            Me.Enabled = True                       ' Mono は使用不可のフォームを閉じない
             Me.Close()
         End With
 
