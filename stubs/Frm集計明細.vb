@@ -1,6 +1,6 @@
 '*******************************************************************************
 ' 代替: 各社共通の集計フォーム cls共通.Frm集計明細（本物は入手できない）。
-' ShowDialog で表示し、パラメータどおりの集計 SQL を売上集計表 URTZM に一度だけ流して閉じる。
+' ShowDialog ごとに、パラメータどおりの集計 SQL を売上集計表 URTZM に一度だけ流す（窓は出さない）。
 ' 結果は gudtOutTable_1。失敗した時は gblnCancel = True（メッセージボックスで知らせる）。
 '*******************************************************************************
 Imports Npgsql
@@ -48,7 +48,6 @@ Namespace cls共通
 
         Public Sub New()
             Me.Text = "集計明細"
-            Me.ShowInTaskbar = False
             subPara_new()
         End Sub
 
@@ -87,14 +86,11 @@ Namespace cls共通
             Next
         End Sub
 
-        '表示されるたび（ShowDialog ごと）に一度集計して閉じる
-        Private Sub Frm集計明細_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.VisibleChanged
-            If Me.Visible = False Then Exit Sub
-            Me.BeginInvoke(New MethodInvoker(Sub()
-                                                 sub集計実行()
-                                                 Me.Close()
-                                             End Sub))
-        End Sub
+        'ShowDialog ごとに一度集計する（窓は出さない。ウィンドウマネージャーの有無で閉じ方が変わらないように）
+        Public Shadows Function ShowDialog() As DialogResult
+            sub集計実行()
+            Return If(gblnCancel, DialogResult.Cancel, DialogResult.OK)
+        End Function
 
         Private Sub sub集計実行()
             Dim lst項目 As New List(Of String)
