@@ -41,7 +41,13 @@ Public Class mFrmRptPrint
                 subPDF出力()
         End Select
         mbmp画面.Dispose()
-        Me.Close()
+        'Close はほかのモーダル画面（カレンダー）がアクティブだと効かない（ウィンドウマネージャーの下）ので、結果で閉じる
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    '閉じて隠れる時、キーを呼んだ画面へ戻す（X の入力フォーカスは動かないので、Mono はこの画面に預けたままにする）
+    Private Sub mFrmRptPrint_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible = False And Me.Owner IsNot Nothing Then Me.Owner.Focus()
     End Sub
 
     Private Sub mPrintDocument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles mPrintDocument.PrintPage
