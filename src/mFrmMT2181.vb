@@ -535,6 +535,7 @@ Public Class mFrmMT2181
 
                 objStreamReader.Close()
                 Me.Close()
+                End                                 ' Mono は使用不可のフォームを閉じず Shown へ進むので、ここで終わる
             End Try
         Else
 
