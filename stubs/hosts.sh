@@ -3,7 +3,8 @@
 #   PostgreSQL 15 … 本来の Oracle データベースの代わり。src/INI/初期設定.xml の Xmlオラクル の
 #                    ポート・データベース・ユーザーで localhost に起動し、初回だけ db/schema.sql を入れる
 #   CUPS + cups-pdf … 事務所のプリンターの代わり（印刷は cups-pdf の出力フォルダに PDF で残る）
-#   Xvfb            … 画面が無い時の X ディスプレイ
+#   Xvfb + openbox  … 画面が無い時の X ディスプレイと、デスクトップと同じウィンドウマネージャー
+#   stubs/fonts.conf … Windows のフォント MS UI Gothic の代わり（FONTCONFIG_FILE）
 _top=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
 _conn=$(grep -ao 'Host=[^<]*' "$_top/src/INI/初期設定.xml")          # INI は Shift_JIS
 _port=$(sed 's/.*Port=\([0-9]*\).*/\1/' <<<"$_conn")
@@ -39,11 +40,16 @@ if ! lpstat -p PDF >/dev/null 2>&1; then
 fi
 lpadmin -d PDF
 
-# Xvfb
+# MS UI Gothic → IPAGothic
+export FONTCONFIG_FILE="$_top/stubs/fonts.conf"
+
+# Xvfb と openbox（Xvfb を起動した時だけ）
 if [ -z "${DISPLAY:-}" ]; then
     if ! pgrep -f "Xvfb :99" >/dev/null; then
         Xvfb :99 -screen 0 1920x1200x24 -nolisten tcp >/tmp/mt2181-hosts/xvfb.log 2>&1 &
         sleep 2
+        DISPLAY=:99 openbox >/tmp/mt2181-hosts/openbox.log 2>&1 &
+        sleep 1
     fi
     export DISPLAY=:99
 fi
