@@ -65,17 +65,18 @@ Public Module テスト操作
             Sub()
                 If exErr Is Nothing AndAlso sw.Elapsed.TotalSeconds > 60 Then
                     exErr = New TimeoutException("手順 " & (手順.Length - que.Count + 1) & " が終わりません")
-                    tmr.Stop()
-                    sub全画面を閉じる()
                 End If
-                If blnBusy = True Or exErr IsNot Nothing Then Exit Sub
+                '失敗したら全画面が閉じるまで閉じ直す（ウィンドウマネージャーの下では、アクティブでないモーダル画面は閉じない）
+                If exErr IsNot Nothing Then
+                    sub全画面を閉じる()
+                    Exit Sub
+                End If
+                If blnBusy = True Then Exit Sub
                 blnBusy = True
                 Try
                     If que.Count > 0 AndAlso que.Peek()() = True Then que.Dequeue()
                 Catch ex As Exception
                     exErr = ex
-                    tmr.Stop()
-                    sub全画面を閉じる()
                 Finally
                     blnBusy = False
                 End Try
@@ -159,6 +160,8 @@ Public Module テスト操作
         For Each frm As Form In Application.OpenForms
             frms.Insert(0, frm)
         Next
+        '始めのフォームはほかが閉じてから（入れ子のループの中で閉じると、終わりの知らせをそのループが取ってしまう）
+        If frms.Count > 1 Then frms.RemoveAt(frms.Count - 1)
         For Each frm As Form In frms
             frm.Enabled = True
             frm.Close()
