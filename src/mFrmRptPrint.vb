@@ -6,12 +6,16 @@ Public Class mFrmRptPrint
 
     Private mbmp画面 As Bitmap
     Private WithEvents mPrintDocument As New PrintDocument
+    Private mfrm呼出元 As Form                             'キーを持っていた画面（閉じた後に返す）
 
     Public Sub New()
         Me.Text = "帳票出力"
         Me.ClientSize = New Size(240, 40)
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.ShowInTaskbar = False
+        For Each frm As Form In Application.OpenForms
+            If frm.ContainsFocus = True Then mfrm呼出元 = frm
+        Next
     End Sub
 
     Private Sub mFrmRptPrint_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
@@ -45,9 +49,9 @@ Public Class mFrmRptPrint
         Me.DialogResult = DialogResult.OK
     End Sub
 
-    '閉じて隠れる時、キーを呼んだ画面へ戻す（X の入力フォーカスは動かないので、Mono はこの画面に預けたままにする）
+    '閉じて隠れる時、キーを呼出元へ返す（すぐ閉じると X の入力フォーカスが動かず、Mono はキーをこの画面に預けたままにする）
     Private Sub mFrmRptPrint_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        If Me.Visible = False And Me.Owner IsNot Nothing Then Me.Owner.Focus()
+        If Me.Visible = False And mfrm呼出元 IsNot Nothing Then mfrm呼出元.Focus()
     End Sub
 
     Private Sub mPrintDocument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles mPrintDocument.PrintPage
