@@ -1234,6 +1234,7 @@ Public Class mFrmMT2181
                 Case C_F設定            '設定
                     frm設定 = New FrmMT2181_設定
                     frm設定.ShowDialog()
+                    frm設定.Dispose()
                     frm設定 = Nothing
 
                     .CntFP.cntsubFP_Disp(C_F終了)
@@ -1249,11 +1250,13 @@ Public Class mFrmMT2181
                     Call subScreenImage_Get()
                     gintPrintType = 1
                     frmRptPrint.ShowDialog()
+                    frmRptPrint.Dispose()
                     frmRptPrint = Nothing
                 Case C_F即印刷
                     Call subScreenImage_Get()
                     gintPrintType = 2
                     frmRptPrint.ShowDialog()
+                    frmRptPrint.Dispose()
                     frmRptPrint = Nothing
                 Case C_FＰＤＦ          'PDFファイル作成
 
@@ -1264,6 +1267,7 @@ Public Class mFrmMT2181
                     If intRtn = 0 Then
                         gintPrintType = 3
                         frmRptPrint.ShowDialog()
+                        frmRptPrint.Dispose()
                         frmRptPrint = Nothing
                     End If
 
@@ -1318,6 +1322,7 @@ Public Class mFrmMT2181
             Else
                 bmp.Save("LOCALUSER\" & gobjCommDB.gstrUSER_ID & "\ScreenImage.bmp", Imaging.ImageFormat.Bmp)
             End If
+            bmp.Dispose()
 
         End If
     End Sub
