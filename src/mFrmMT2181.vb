@@ -33,22 +33,10 @@ Public Class mFrmMT2181
     Private Const C_FＣＳＶ As Integer = 8
     Private Const C_F実行 As Integer = 12
     Private Const C_F担当 As Integer = 13
-    ''' <summary>
-    ''' The value 17 also serves as field position 17 in the record parsers, which is the Memo1
-    ''' field of an item record.
-    ''' </summary>
     Private Const C_F設定 As Integer = 17
     '状態用Ｃｏｎｓｔ
     Private Const C_RBN1_1 As Integer = 31
-    ''' <summary>
-    ''' The value 32 doubles as an index. subDatatable_To_配列 sums every day of the current period
-    ''' into Frmカレンダー.udtDay_Data(32), so changing this constant moves that total.
-    ''' </summary>
     Private Const C_RBN1_2 As Integer = 32
-    ''' <summary>
-    ''' The value 33 doubles as the index of the last-year total in udtDay_Data. The 昨年 routines add
-    ''' into this slot.
-    ''' </summary>
     Private Const C_RBN1_3 As Integer = 33
     Private Const C_RBN1_4 As Integer = 34
     Private Const C_RBN1_5 As Integer = 35
@@ -59,10 +47,6 @@ Public Class mFrmMT2181
     Private Const C_RBN2_4 As Integer = 44
     Private Const C_RBN2_5 As Integer = 45
     Private Const C_RBN2_6 As Integer = 46
-    ''' <summary>
-    ''' The value 51 is also used as a gPara取得 index in subプリント実行処理, so renumbering it changes which
-    ''' aggregation flag is set.
-    ''' </summary>
     Private Const C_RBN3_1 As Integer = 51
     Private Const C_RBN3_2 As Integer = 52
     Private Const C_RBN3_3 As Integer = 53
@@ -79,11 +63,6 @@ Public Class mFrmMT2181
     Private Const C_仕入先 As Integer = 7
     Private Const C_メーカー As Integer = 8
     Private Const C_商品 As Integer = 9
-    ''' <summary>
-    ''' C_得意先, C_担当者, C_レポート and C_レジ are also used as plain field positions 10, 11, 14 and 15 when
-    ''' splitting definition records, and C_レジ as message number 15. Renumbering them shifts those
-    ''' reads.
-    ''' </summary>
     Private Const C_得意先 As Integer = 10
     Private Const C_担当者 As Integer = 11
     Private Const C_担当者変更 As Integer = 91
@@ -100,17 +79,11 @@ Public Class mFrmMT2181
     Private Const C_ラジオ3 As Integer = 3
     '各ヘッダーのConst
     Private Const C_ヘッダー1 As Integer = 1
-    ''' <summary>
-    ''' C_ヘッダー1 to C_ヘッダー4 double as field positions 1 to 4 and as command-line slots 1 to 4.
-    ''' </summary>
     Private Const C_ヘッダー2 As Integer = 2
     Private Const C_ヘッダー3 As Integer = 3
     Private Const C_ヘッダー4 As Integer = 4
     '基本-バラ
     Private Const C_基本 As Integer = 0
-    ''' <summary>
-    ''' C_バラ = 1 is also used as a gPara明細 index in subプリント実行処理.
-    ''' </summary>
     Private Const C_バラ As Integer = 1
     '部門売上
     Private Const C_P部門売上 As Integer = 1
@@ -377,8 +350,7 @@ Public Class mFrmMT2181
             .CntHP.mcntHP_NAME(7) = "担当者:"
             .CntHP.mcntHP_NAME(8) = Format(glngIni担当者, "00000")
             If Len(mXml画面定義.Xmlプリンター.Trim) > 0 Then
-                ' C_担当者 is 11 here, so a configured printer name is shown in header slot 11.
-                .CntHP.mcntHP_NAME(C_担当者) = mXml画面定義.Xmlプリンター
+                .CntHP.mcntHP_NAME(11) = mXml画面定義.Xmlプリンター
             End If
             .CntHP.mcntHP_Disp()
 
@@ -481,14 +453,14 @@ Public Class mFrmMT2181
             If .gudtラジオボックス項目Data(C_ラジオ2).mintFlag = 1 Then
                 ' The first command-line field selects calendar option 1 to 6. A missing,
                 ' non-numeric, zero or out-of-range value falls back to option 6.
-                If gudtCommandData(C_ヘッダー1).mstrConnand = vbNullString Then
+                If gudtCommandData(1).mstrConnand = vbNullString Then
                     .gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm6_Chk = True                           'NotUse
-                ElseIf IsNumeric(gudtCommandData(C_ヘッダー1).mstrConnand) = False Then
+                ElseIf IsNumeric(gudtCommandData(1).mstrConnand) = False Then
                     .gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm6_Chk = True                           'NotUse
-                ElseIf CInt(gudtCommandData(C_ヘッダー1).mstrConnand) = 0 Then
+                ElseIf CInt(gudtCommandData(1).mstrConnand) = 0 Then
                     .gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm6_Chk = True                           'NotUse
                 Else
-                    Select Case CInt(gudtCommandData(C_ヘッダー1).mstrConnand)
+                    Select Case CInt(gudtCommandData(1).mstrConnand)
                         Case 1
                             .gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm1_Chk = True                           '部門
                         Case 2
@@ -601,15 +573,15 @@ Public Class mFrmMT2181
 
         '店舗
         strData = Split(mXml画面定義.Xml店舗, ",")
-        sub各項目定義変換処理(strData, 1)
+        sub各項目定義変換処理(strData, C_店舗)
 
         '年月
         strData = Split(mXml画面定義.Xml年月, ",")
-        sub各項目定義変換処理(strData, 2)
+        sub各項目定義変換処理(strData, C_年月)
 
         '日付
         strData = Split(mXml画面定義.Xml日付, ",")
-        sub各項目定義変換処理(strData, 3)
+        sub各項目定義変換処理(strData, C_日付)
 
         '大分類
         strData = Split(mXml画面定義.Xml大分類, ",")
@@ -661,35 +633,35 @@ Public Class mFrmMT2181
 
         'チェック1
         strData = Split(mXml画面定義.Xmlチェック1, ",")
-        subチェックボックス定義変換処理(strData, 1)
+        subチェックボックス定義変換処理(strData, C_チェック1)
 
         'チェック2
         strData = Split(mXml画面定義.Xmlチェック2, ",")
-        subチェックボックス定義変換処理(strData, 2)
+        subチェックボックス定義変換処理(strData, C_チェック2)
 
         'ラジオ1
         strData = Split(mXml画面定義.Xmlラジオ1, ",")
-        subラジオボックス定義変換処理(strData, 1)
+        subラジオボックス定義変換処理(strData, C_ラジオ1)
 
         'ラジオ2
         strData = Split(mXml画面定義.Xmlラジオ2, ",")
-        subラジオボックス定義変換処理(strData, 2)
+        subラジオボックス定義変換処理(strData, C_ラジオ2)
 
         'ラジオ3
         strData = Split(mXml画面定義.Xmlラジオ3, ",")
-        subラジオボックス定義変換処理(strData, 3)
+        subラジオボックス定義変換処理(strData, C_ラジオ3)
 
         '帳票ヘッダー1
         strData = Split(mXml画面定義.Xml帳票ヘッダーA, ",")
-        sub帳票ヘッダー項目定義変換処理(strData, 1)
+        sub帳票ヘッダー項目定義変換処理(strData, C_ヘッダー1)
 
         '帳票ヘッダー2
         strData = Split(mXml画面定義.Xml帳票ヘッダーB, ",")
-        sub帳票ヘッダー項目定義変換処理(strData, 2)
+        sub帳票ヘッダー項目定義変換処理(strData, C_ヘッダー2)
 
         '帳票ヘッダー3
         strData = Split(mXml画面定義.Xml帳票ヘッダーC, ",")
-        sub帳票ヘッダー項目定義変換処理(strData, 3)
+        sub帳票ヘッダー項目定義変換処理(strData, C_ヘッダー3)
 
         '帳票ヘッダー4
         strData = Split(mXml画面定義.Xml帳票ヘッダーD, ",")
@@ -713,13 +685,13 @@ Public Class mFrmMT2181
         For intI = 0 To strData.GetUpperBound(0)
             Select Case intI
                 Case 0
-                    gudtCommandData(C_ヘッダー1).mstrConnand = strData(0)
+                    gudtCommandData(1).mstrConnand = strData(0)
                 Case 1
-                    gudtCommandData(C_ヘッダー2).mstrConnand = strData(1)
+                    gudtCommandData(2).mstrConnand = strData(1)
                 Case 2
-                    gudtCommandData(C_ヘッダー3).mstrConnand = strData(2)
+                    gudtCommandData(3).mstrConnand = strData(2)
                 Case 3
-                    gudtCommandData(C_ヘッダー4).mstrConnand = strData(3)
+                    gudtCommandData(4).mstrConnand = strData(3)
                 Case 4
                     gudtCommandData(5).mstrConnand = strData(4)
                 Case Else
@@ -736,23 +708,23 @@ Public Class mFrmMT2181
     Private Sub sub帳票ヘッダー項目定義変換処理(ByVal strData() As String, ByVal intI As Integer)
 
         With gudt帳票ヘッダー項目Data(intI)
-            .mstrHeaderNm1 = strData(C_ヘッダー1)
-            .mstrHeaderNm2 = strData(C_ヘッダー2)
-            .mstrHeaderNm3 = strData(C_ヘッダー3)
-            .mstrHeaderNm4 = strData(C_ヘッダー4)
+            .mstrHeaderNm1 = strData(1)
+            .mstrHeaderNm2 = strData(2)
+            .mstrHeaderNm3 = strData(3)
+            .mstrHeaderNm4 = strData(4)
             .mstrHeaderNm5 = strData(5)
             .mstrHeaderNm6 = strData(6)
             .mstrHeaderNm7 = strData(7)
             .mstrHeaderNm8 = strData(8)
             .mstrHeaderNm9 = strData(9)
-            .mstrHeaderNm10 = strData(C_得意先)
-            .mstrHeaderNm11 = strData(C_担当者)
+            .mstrHeaderNm10 = strData(10)
+            .mstrHeaderNm11 = strData(11)
             .mstrHeaderNm12 = strData(12)
             .mstrHeaderNm13 = strData(13)
-            .mstrHeaderNm14 = strData(C_レポート)
-            .mstrHeaderNm15 = strData(C_レジ)
+            .mstrHeaderNm14 = strData(14)
+            .mstrHeaderNm15 = strData(15)
             .mstrHeaderNm16 = strData(16)
-            .mstrHeaderNm17 = strData(C_F設定)
+            .mstrHeaderNm17 = strData(17)
             .mstrHeaderNm18 = strData(18)
             .mstrHeaderNm19 = strData(19)
             .mstrHeaderNm20 = strData(20)
@@ -779,27 +751,27 @@ Public Class mFrmMT2181
     Private Sub subチェックボックス定義変換処理(ByVal strData() As String, ByVal intI As Integer)
 
         With gudtチェックボックス項目Data(intI)
-            .mintFlag = CInt(strData(C_ヘッダー1))
-            .mstrGbxNm = strData(C_ヘッダー2)
+            .mintFlag = CInt(strData(1))
+            .mstrGbxNm = strData(2)
 
-            .mintLocationX = CInt(strData(C_ヘッダー3))
-            .mintLocationY = CInt(strData(C_ヘッダー4))
+            .mintLocationX = CInt(strData(3))
+            .mintLocationY = CInt(strData(4))
             .mintSizeWidth = CInt(strData(5))
             .mintSizeHeight = CInt(strData(6))
 
             .mblnchkNm1Flag = CBool(strData(7))
             .mintchkNm1_X = CInt(strData(8))
             .mintchkNm1_Y = CInt(strData(9))
-            .mstrchkNm1 = strData(C_得意先)
+            .mstrchkNm1 = strData(10)
 
-            .mblnchkNm2Flag = CBool(strData(C_担当者))
+            .mblnchkNm2Flag = CBool(strData(11))
             .mintchkNm2_X = CInt(strData(12))
             .mintchkNm2_Y = CInt(strData(13))
-            .mstrchkNm2 = strData(C_レポート)
+            .mstrchkNm2 = strData(14)
 
-            .mblnchkNm3Flag = CBool(strData(C_レジ))
+            .mblnchkNm3Flag = CBool(strData(15))
             .mintchkNm3_X = CInt(strData(16))
-            .mintchkNm3_Y = CInt(strData(C_F設定))
+            .mintchkNm3_Y = CInt(strData(17))
             .mstrchkNm3 = strData(18)
 
             .mblnchkNm4Flag = CBool(strData(19))
@@ -828,27 +800,27 @@ Public Class mFrmMT2181
     Private Sub subラジオボックス定義変換処理(ByVal strData() As String, ByVal intI As Integer)
 
         With gudtラジオボックス項目Data(intI)
-            .mintFlag = CInt(strData(C_ヘッダー1))
-            .mstrGbxNm = strData(C_ヘッダー2)
+            .mintFlag = CInt(strData(1))
+            .mstrGbxNm = strData(2)
 
-            .mintLocationX = CInt(strData(C_ヘッダー3))
-            .mintLocationY = CInt(strData(C_ヘッダー4))
+            .mintLocationX = CInt(strData(3))
+            .mintLocationY = CInt(strData(4))
             .mintSizeWidth = CInt(strData(5))
             .mintSizeHeight = CInt(strData(6))
 
             .mblnchkNm1Flag = CBool(strData(7))
             .mintchkNm1_X = CInt(strData(8))
             .mintchkNm1_Y = CInt(strData(9))
-            .mstrchkNm1 = strData(C_得意先)
+            .mstrchkNm1 = strData(10)
 
-            .mblnchkNm2Flag = CBool(strData(C_担当者))
+            .mblnchkNm2Flag = CBool(strData(11))
             .mintchkNm2_X = CInt(strData(12))
             .mintchkNm2_Y = CInt(strData(13))
-            .mstrchkNm2 = strData(C_レポート)
+            .mstrchkNm2 = strData(14)
 
-            .mblnchkNm3Flag = CBool(strData(C_レジ))
+            .mblnchkNm3Flag = CBool(strData(15))
             .mintchkNm3_X = CInt(strData(16))
-            .mintchkNm3_Y = CInt(strData(C_F設定))
+            .mintchkNm3_Y = CInt(strData(17))
             .mstrchkNm3 = strData(18)
 
             .mblnchkNm4Flag = CBool(strData(19))
@@ -886,16 +858,16 @@ Public Class mFrmMT2181
             .mintTabStop = CInt(strData(7))                'Tabs
             .mintHome = CInt(strData(8))                   'Home
             .mintOrder = CInt(strData(9))                  'Order
-            .mintNoteFlag = CInt(strData(C_得意先))      'Note
-            .mstrNoteContents = strData(C_担当者)        'NoteContents
+            .mintNoteFlag = CInt(strData(10))      'Note
+            .mstrNoteContents = strData(11)        'NoteContents
             .mintToTxtFlag = CInt(strData(12))    'ToTxtFlag
             ' InitFrom and InitTo are read as Long because limits such as the product upper bound
             ' 9999999999999 exceed the Integer maximum of 2147483647.
             .mlngInitFrom = CLng(strData(13))            'InitFrom
-            .mlngInitTo = CLng(strData(C_レポート))      'InitTo
-            .mintNnsMaxByte = CInt(strData(C_レジ))      'NnsMaxByte
+            .mlngInitTo = CLng(strData(14))      'InitTo
+            .mintNnsMaxByte = CInt(strData(15))      'NnsMaxByte
             .mintCopyFlag = CInt(strData(16))                       'CopyFlag
-            .mstrMemo1 = strData(C_F設定)                           'Memo1
+            .mstrMemo1 = strData(17)                           'Memo1
             .mstrMemo2 = strData(18)                              'Meno2
         End With
 
@@ -915,7 +887,7 @@ Public Class mFrmMT2181
                 gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
             End If
         End With
-        gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+        gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
 
         gobjCommDB.mstrCSV_Write_Title = Replace(gHeaderTitle, "　", "") & "ＣＳＶ書出し"
         ' With CSV_WRITE_Last = 1 the dialog starts in the last folder used; otherwise it starts
@@ -950,7 +922,7 @@ Public Class mFrmMT2181
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
 
             ' The last folder is remembered only after both the header and detail writes succeed;
             ' FormClosed saves it.
@@ -962,21 +934,21 @@ Public Class mFrmMT2181
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
         ElseIf intCSV_Write_Status = 2 Then
             With gobjCommDB
                 If .FncGET_MSG(22, 22) = True Then
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
         Else
             With gobjCommDB
                 If .FncGET_MSG(20, 20) = True Then
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
         End If
 
     End Sub
@@ -1226,9 +1198,9 @@ Public Class mFrmMT2181
 
         With gFrmプリント範囲
             .CntFP.mcntFPintPbar(1) = 0
-            .CntFP.cntsubFP_Disp(C_F即印刷)
+            .CntFP.cntsubFP_Disp(6)
             .CntFP.mcntFPstrMsg = ""
-            .CntFP.cntsubFP_Disp(C_F印刷)
+            .CntFP.cntsubFP_Disp(5)
 
             Select Case e
                 Case C_F設定            '設定
@@ -1237,7 +1209,7 @@ Public Class mFrmMT2181
                     frm設定.Dispose()
                     frm設定 = Nothing
 
-                    .CntFP.cntsubFP_Disp(C_F終了)
+                    .CntFP.cntsubFP_Disp(1)
                 Case C_F終了
                     ' The operator chosen on the print-range form is copied back so FormClosed
                     ' stores it.
@@ -1282,7 +1254,7 @@ Public Class mFrmMT2181
                         ' unopened.
                         If mdecRec_Cnt > 0 Then
                             Call subカレンダー実行()
-                            .CntFP.cntsubFP_Disp(C_F終了)
+                            .CntFP.cntsubFP_Disp(1)
                         End If
                     End If
                 Case C_RBN1_1, C_RBN1_2, C_RBN1_3
@@ -1348,7 +1320,7 @@ Public Class mFrmMT2181
                         gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                     End If
                 End With
-                .CntFP.cntsubFP_Disp(C_F印刷)
+                .CntFP.cntsubFP_Disp(5)
                 fnc実行条件チェック = False
                 Exit Function
             End If
@@ -1630,12 +1602,12 @@ Public Class mFrmMT2181
                     End If
                 End If
 
-                ' The product code goes into parameter slot 10 (the value of C_得意先), with From and
-                ' To both set to the one code.
+                ' The product code goes into parameter slot 10, with From and To both set to the one
+                ' code.
                 If gudt項目Data(C_商品).mintFlag = 1 Then
-                    .gPara基本(C_得意先).blnWhereFlag = True
-                    .gPara基本(C_得意先).lngFrom = CLng(gFrmプリント範囲.txt商品From.Text)
-                    .gPara基本(C_得意先).lngTo = CLng(gFrmプリント範囲.txt商品From.Text)
+                    .gPara基本(10).blnWhereFlag = True
+                    .gPara基本(10).lngFrom = CLng(gFrmプリント範囲.txt商品From.Text)
+                    .gPara基本(10).lngTo = CLng(gFrmプリント範囲.txt商品From.Text)
 
                 End If
             End If
@@ -1692,28 +1664,28 @@ Public Class mFrmMT2181
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
         ElseIf intCSV_Write_Status = 1 Then
             With gobjCommDB
                 If .FncGET_MSG(21, 21) = True Then
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
         ElseIf intCSV_Write_Status = 2 Then
             With gobjCommDB
                 If .FncGET_MSG(23, 23) = True Then
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
         Else
             With gobjCommDB
                 If .FncGET_MSG(20, 20) = True Then
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
         End If
         Return intCSV_Write_Status
 
@@ -1740,13 +1712,13 @@ Public Class mFrmMT2181
             ' current-period passes, two last-year passes and eleven monthly passes, 1 + 2 + 2 +
             ' 11 = 16.
             .CntFP.mcntFPintPbar(1) = mintStepCo
-            .CntFP.cntsubFP_Disp(C_F即印刷)
+            .CntFP.cntsubFP_Disp(6)
             With gobjCommDB
                 If .FncGET_MSG(37, 37) = True Then
                     gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End If
             End With
-            gFrmプリント範囲.CntFP.cntsubFP_Disp(C_F印刷)
+            gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
 
 
             '個別店舗・全店判別用ＳＥＴ
@@ -1777,14 +1749,14 @@ Public Class mFrmMT2181
 
             mintStepCo = mintStepCo + 1
             .CntFP.mcntFPintPbar(1) = mintStepCo
-            .CntFP.cntsubFP_Disp(C_F即印刷)
+            .CntFP.cntsubFP_Disp(6)
 
             With gFrm集計明細
 
                 .gParaヒント(4).strHinto = " /* +INDEX(urtzm_idx_2) */ "
                 .gPara基本(1).intGroup = 0                 '基準日付
-                .gPara取得(C_RBN3_1).blnGetFlag = True            '客数
-                .gPara明細(C_バラ).blnGetFlag = True            '日付
+                .gPara取得(51).blnGetFlag = True            '売上
+                .gPara明細(1).blnGetFlag = True            '日付
                 .gPara明細(4).blnGetFlag = True            '売上数量
                 .gPara明細(7).blnGetFlag = True            '売上構成比
 
@@ -1803,7 +1775,7 @@ Public Class mFrmMT2181
 
             mintStepCo = mintStepCo + 1
             .CntFP.mcntFPintPbar(1) = mintStepCo
-            .CntFP.cntsubFP_Disp(C_F即印刷)
+            .CntFP.cntsubFP_Disp(6)
             With gFrm集計明細
 
                 .gParaヒント(4).strHinto = " /* +INDEX(urtzm_idx_2) */ "
@@ -1836,7 +1808,7 @@ Public Class mFrmMT2181
             ' same month one year earlier.
             mintStepCo = mintStepCo + 1
             .CntFP.mcntFPintPbar(1) = mintStepCo
-            .CntFP.cntsubFP_Disp(C_F即印刷)
+            .CntFP.cntsubFP_Disp(6)
 
             '集計明細パラメータクリア
             gFrm集計明細.subPara_new()
@@ -1852,8 +1824,8 @@ Public Class mFrmMT2181
                 ' Last year is grouped by store, not by date, so its rows are summed into the
                 ' single last-year slot.
                 .gPara基本(3).intGroup = 0                 '店舗
-                .gPara取得(C_RBN3_1).blnGetFlag = True            '客数
-                .gPara明細(C_バラ).blnGetFlag = True            '日付
+                .gPara取得(51).blnGetFlag = True            '売上
+                .gPara明細(1).blnGetFlag = True            '日付
                 .gPara明細(4).blnGetFlag = True            '売上数量
                 .gPara明細(7).blnGetFlag = True            '売上構成比
                 .ShowDialog()
@@ -1869,7 +1841,7 @@ Public Class mFrmMT2181
 
             mintStepCo = mintStepCo + 1
             .CntFP.mcntFPintPbar(1) = mintStepCo
-            .CntFP.cntsubFP_Disp(C_F即印刷)
+            .CntFP.cntsubFP_Disp(6)
 
             '前年データの集計
 
@@ -1909,7 +1881,7 @@ Public Class mFrmMT2181
 
                 mintStepCo = mintStepCo + 1
                 .CntFP.mcntFPintPbar(1) = mintStepCo
-                .CntFP.cntsubFP_Disp(C_F即印刷)
+                .CntFP.cntsubFP_Disp(6)
 
                 dtmPreBaseDate = dtmDate.AddMonths(-intI)
 
@@ -1937,8 +1909,8 @@ Public Class mFrmMT2181
 
                     .gParaヒント(4).strHinto = " /* +INDEX(urtzm_idx_2) */ "
                     .gPara基本(3).intGroup = 0                 '店舗
-                    .gPara取得(C_RBN3_1).blnGetFlag = True            '客数
-                    .gPara明細(C_バラ).blnGetFlag = True            '日付
+                    .gPara取得(51).blnGetFlag = True            '売上
+                    .gPara明細(1).blnGetFlag = True            '日付
                     .gPara明細(4).blnGetFlag = True            '売上数量
                     .ShowDialog()
 
@@ -1959,16 +1931,16 @@ Public Class mFrmMT2181
 
 
             .CntFP.mcntFPintPbar(1) = 0
-            .CntFP.cntsubFP_Disp(C_F即印刷)
+            .CntFP.cntsubFP_Disp(6)
             .CntFP.mcntFPstrMsg = ""
-            .CntFP.cntsubFP_Disp(C_F印刷)
+            .CntFP.cntsubFP_Disp(5)
 
             ' Message 15 is shown, and focus returns to the store field, or to the date field when
             ' the store is locked.
             If mdecRec_Cnt = 0 Then
                 '件数０の場合の処理
                 With gobjCommDB
-                    If .FncGET_MSG(C_レジ, C_レジ) = True Then
+                    If .FncGET_MSG(15, 15) = True Then
                         MsgBox(.mstrMsg_1)
                     End If
                 End With
@@ -1979,7 +1951,7 @@ Public Class mFrmMT2181
                     .txt日付From.Focus()
                 End If
                 .CntFP.mcntFPintPbar(1) = 0
-                .CntFP.cntsubFP_Disp(C_F即印刷)
+                .CntFP.cntsubFP_Disp(6)
             End If
         End With
 
@@ -2044,10 +2016,10 @@ Public Class mFrmMT2181
                 .udtDay_Data(intI).lngUrkei = CInt(drowTable.Item("URKEI").ToString())
                 .udtDay_Data(intI).intSori = CInt(drowTable.Item("SORI").ToString())
 
-                .udtDay_Data(C_RBN1_2).intKyaku = .udtDay_Data(C_RBN1_2).intKyaku + CInt(drowTable.Item("KYAKU").ToString())
-                .udtDay_Data(C_RBN1_2).intKosu = .udtDay_Data(C_RBN1_2).intKosu + CInt(drowTable.Item("KOSU").ToString())
-                .udtDay_Data(C_RBN1_2).lngUrkei = .udtDay_Data(C_RBN1_2).lngUrkei + CInt(drowTable.Item("URKEI").ToString())
-                .udtDay_Data(C_RBN1_2).intSori = .udtDay_Data(C_RBN1_2).intSori + CInt(drowTable.Item("SORI").ToString())
+                .udtDay_Data(32).intKyaku = .udtDay_Data(32).intKyaku + CInt(drowTable.Item("KYAKU").ToString())
+                .udtDay_Data(32).intKosu = .udtDay_Data(32).intKosu + CInt(drowTable.Item("KOSU").ToString())
+                .udtDay_Data(32).lngUrkei = .udtDay_Data(32).lngUrkei + CInt(drowTable.Item("URKEI").ToString())
+                .udtDay_Data(32).intSori = .udtDay_Data(32).intSori + CInt(drowTable.Item("SORI").ToString())
             Next
         End With
 
@@ -2064,9 +2036,9 @@ Public Class mFrmMT2181
         With Frmカレンダー
             For Each drowGCalen In gFrm集計明細.gudtOutTable_1.Rows
 
-                .udtDay_Data(C_RBN1_3).intKosu = .udtDay_Data(C_RBN1_3).intKosu + CInt(drowGCalen.Item("URIALL_KOSU").ToString())
-                .udtDay_Data(C_RBN1_3).lngUrkei = .udtDay_Data(C_RBN1_3).lngUrkei + CInt(drowGCalen.Item("URIALL_URKEI").ToString())
-                .udtDay_Data(C_RBN1_3).intSori = .udtDay_Data(C_RBN1_3).intSori + CInt(drowGCalen.Item("URIALL_SORI").ToString())
+                .udtDay_Data(33).intKosu = .udtDay_Data(33).intKosu + CInt(drowGCalen.Item("URIALL_KOSU").ToString())
+                .udtDay_Data(33).lngUrkei = .udtDay_Data(33).lngUrkei + CInt(drowGCalen.Item("URIALL_URKEI").ToString())
+                .udtDay_Data(33).intSori = .udtDay_Data(33).intSori + CInt(drowGCalen.Item("URIALL_SORI").ToString())
             Next
         End With
 
@@ -2080,7 +2052,7 @@ Public Class mFrmMT2181
         With Frmカレンダー
             For Each drowGCalen In gFrm集計明細.gudtOutTable_1.Rows
 
-                .udtDay_Data(C_RBN1_3).intKyaku = .udtDay_Data(C_RBN1_3).intKyaku + CInt(drowGCalen.Item("KYAKU_KSUU").ToString())
+                .udtDay_Data(33).intKyaku = .udtDay_Data(33).intKyaku + CInt(drowGCalen.Item("KYAKU_KSUU").ToString())
             Next
         End With
 
@@ -2116,9 +2088,9 @@ Public Class mFrmMT2181
 
         With gFrmプリント範囲
             .CntFP.mcntFPintPbar(1) = 0
-            .CntFP.cntsubFP_Disp(C_F即印刷)
+            .CntFP.cntsubFP_Disp(6)
             .CntFP.mcntFPstrMsg = ""
-            .CntFP.cntsubFP_Disp(C_F印刷)
+            .CntFP.cntsubFP_Disp(5)
 
         End With
 
