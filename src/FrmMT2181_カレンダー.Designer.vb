@@ -571,7 +571,7 @@ Partial Class FrmMT2181_カレンダー
         Me.lbl部門.Location = New System.Drawing.Point(504, 94)
         Me.lbl部門.Name = "lbl部門"
         Me.lbl部門.Size = New System.Drawing.Size(88, 20)
-        Me.lbl部門.TabIndex = C_F実行
+        Me.lbl部門.TabIndex = 12
         Me.lbl部門.Text = "部門 :"
         Me.lbl部門.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lblCondNm

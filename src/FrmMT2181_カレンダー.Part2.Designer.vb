@@ -565,7 +565,7 @@ Partial Public Class FrmMT2181_カレンダー
         Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Label3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3.ForeColor = System.Drawing.Color.White
-        Me.Label3.Location = New System.Drawing.Point(768, C_F実行)
+        Me.Label3.Location = New System.Drawing.Point(768, 12)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(216, 24)
         Me.Label3.TabIndex = 267
@@ -674,7 +674,7 @@ Partial Public Class FrmMT2181_カレンダー
         Me.lblYoubi7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblYoubi7.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi7.Location = New System.Drawing.Point(660, C_F実行)
+        Me.lblYoubi7.Location = New System.Drawing.Point(660, 12)
         Me.lblYoubi7.Name = "lblYoubi7"
         Me.lblYoubi7.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi7.TabIndex = 243

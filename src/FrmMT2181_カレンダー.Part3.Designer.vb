@@ -83,7 +83,7 @@ Partial Class FrmMT2181_カレンダー
         Me.lblYoubi6.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi6.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi6.Location = New System.Drawing.Point(552, C_F実行)
+        Me.lblYoubi6.Location = New System.Drawing.Point(552, 12)
         Me.lblYoubi6.Name = "lblYoubi6"
         Me.lblYoubi6.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi6.TabIndex = 206
@@ -470,7 +470,7 @@ Partial Class FrmMT2181_カレンダー
         Me.lblYoubi5.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi5.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi5.Location = New System.Drawing.Point(444, C_F実行)
+        Me.lblYoubi5.Location = New System.Drawing.Point(444, 12)
         Me.lblYoubi5.Name = "lblYoubi5"
         Me.lblYoubi5.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi5.TabIndex = 169
@@ -857,7 +857,7 @@ Partial Class FrmMT2181_カレンダー
         Me.lblYoubi4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi4.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi4.Location = New System.Drawing.Point(336, C_F実行)
+        Me.lblYoubi4.Location = New System.Drawing.Point(336, 12)
         Me.lblYoubi4.Name = "lblYoubi4"
         Me.lblYoubi4.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi4.TabIndex = 132

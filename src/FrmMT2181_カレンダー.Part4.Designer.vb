@@ -230,7 +230,7 @@ Partial Public Class FrmMT2181_カレンダー
         Me.lblYoubi3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi3.Location = New System.Drawing.Point(228, C_F実行)
+        Me.lblYoubi3.Location = New System.Drawing.Point(228, 12)
         Me.lblYoubi3.Name = "lblYoubi3"
         Me.lblYoubi3.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi3.TabIndex = 95
@@ -627,7 +627,7 @@ Partial Public Class FrmMT2181_カレンダー
         Me.lblYoubi2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi2.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi2.Location = New System.Drawing.Point(120, C_F実行)
+        Me.lblYoubi2.Location = New System.Drawing.Point(120, 12)
         Me.lblYoubi2.Name = "lblYoubi2"
         Me.lblYoubi2.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi2.TabIndex = 58

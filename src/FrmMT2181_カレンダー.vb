@@ -13,10 +13,6 @@ Partial Public Class FrmMT2181_カレンダー
 
     Public gstrTitleName As String
 
-    ''' <summary>
-    ''' These Integer fields are public and hold 0 until something assigns them. Any code holding
-    ''' the form can change them at any time.
-    ''' </summary>
     Public gintIni週開始曜日 As Integer
     Public mint期首 As Integer
     Public mint締日 As Integer
@@ -36,19 +32,9 @@ Partial Public Class FrmMT2181_カレンダー
     Private Const C_P商品売上 As Integer = 1
     Private Const C_Pメーカー売上 As Integer = 1
 
-    ''' <summary>
-    ''' Date fields start at DateTime.MinValue (00:01:01 on 1 January of year 1) until assigned. Any
-    ''' difference taken between them before both are set is counted from that date.
-    ''' </summary>
     Private mdtmS_Date As Date
     Private mdtmE_Date As Date
-    ''' <summary>
-    ''' This field holds 0 until assigned.
-    ''' </summary>
     Private mintS_E_DateSa As Integer
-    ''' <summary>
-    ''' Both fields hold 0 until assigned.
-    ''' </summary>
     Private mint開始場所 As Integer
     Private mint終了場所 As Integer
 

@@ -85,29 +85,29 @@ Partial Public Class FrmMT2181_カレンダー
         'ファンクションキー名称・色設定
 
         CntFP.mcntFPintF_FUNC(0) = True
-        CntFP.mcntFPintF_FUNC(1) = True
-        CntFP.mcntFPstrL_NAME(1) = "F1"
-        CntFP.mcntFPstrB_NAME(1) = "戻る"
-        CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_F終了) = True
+        CntFP.mcntFPstrL_NAME(C_F終了) = "F1"
+        CntFP.mcntFPstrB_NAME(C_F終了) = "戻る"
+        CntFP.mcntFPcolBColor(C_F終了) = Color.LightCoral
+        CntFP.mcntFPcolFColor(C_F終了) = Color.Black
 
-        CntFP.mcntFPintF_FUNC(5) = True
-        CntFP.mcntFPstrL_NAME(5) = "F5"
-        CntFP.mcntFPstrB_NAME(5) = "表示"
-        CntFP.mcntFPcolBColor(5) = gcolB表示
-        CntFP.mcntFPcolFColor(5) = gcolF表示
+        CntFP.mcntFPintF_FUNC(C_F印刷) = True
+        CntFP.mcntFPstrL_NAME(C_F印刷) = "F5"
+        CntFP.mcntFPstrB_NAME(C_F印刷) = "表示"
+        CntFP.mcntFPcolBColor(C_F印刷) = gcolB表示
+        CntFP.mcntFPcolFColor(C_F印刷) = gcolF表示
 
-        CntFP.mcntFPintF_FUNC(6) = True
-        CntFP.mcntFPstrL_NAME(6) = "F6"
-        CntFP.mcntFPstrB_NAME(6) = "即印字"
-        CntFP.mcntFPcolBColor(6) = gcolB即印字
-        CntFP.mcntFPcolFColor(6) = gcolF即印字
+        CntFP.mcntFPintF_FUNC(C_F即印刷) = True
+        CntFP.mcntFPstrL_NAME(C_F即印刷) = "F6"
+        CntFP.mcntFPstrB_NAME(C_F即印刷) = "即印字"
+        CntFP.mcntFPcolBColor(C_F即印刷) = gcolB即印字
+        CntFP.mcntFPcolFColor(C_F即印刷) = gcolF即印字
 
-        CntFP.mcntFPintF_FUNC(7) = True
-        CntFP.mcntFPstrL_NAME(7) = "F7"
-        CntFP.mcntFPstrB_NAME(7) = "ＰＤＦ"
-        CntFP.mcntFPcolBColor(7) = gcolBＰＤＦ
-        CntFP.mcntFPcolFColor(7) = gcolFＰＤＦ
+        CntFP.mcntFPintF_FUNC(C_FＰＤＦ) = True
+        CntFP.mcntFPstrL_NAME(C_FＰＤＦ) = "F7"
+        CntFP.mcntFPstrB_NAME(C_FＰＤＦ) = "ＰＤＦ"
+        CntFP.mcntFPcolBColor(C_FＰＤＦ) = gcolBＰＤＦ
+        CntFP.mcntFPcolFColor(C_FＰＤＦ) = gcolFＰＤＦ
 
         ' Fkey keeps a copy of the enabled flags for keys 1 through 24, taken after all keys above
         ' have been set.
@@ -157,21 +157,20 @@ Partial Public Class FrmMT2181_カレンダー
     ''' </summary>
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
         Select Case e
-            Case 1 'F1
+            Case C_F終了 'F1
                 Me.Close()
 
-            Case 6 'F6
-                RaiseEvent Frmプリント範囲_Out(6)
+            Case C_F即印刷 'F6
+                RaiseEvent Frmプリント範囲_Out(C_F即印刷)
 
-            Case 5 'F5
-                RaiseEvent Frmプリント範囲_Out(5)
+            Case C_F印刷 'F5
+                RaiseEvent Frmプリント範囲_Out(C_F印刷)
 
-            Case 7 'F7
-                RaiseEvent Frmプリント範囲_Out(7)
+            Case C_FＰＤＦ 'F7
+                RaiseEvent Frmプリント範囲_Out(C_FＰＤＦ)
 
 
         End Select
-        e = 0
     End Sub
 #End Region
 
@@ -179,8 +178,6 @@ Partial Public Class FrmMT2181_カレンダー
     Private Sub sub処理開始()
         Dim i As Integer
         Dim Cnt As Integer
-
-        Const mintID As Integer = 0
 
         Cnt = 0
 
@@ -212,13 +209,13 @@ Partial Public Class FrmMT2181_カレンダー
         lblSori_MZ.Text = Format(udtDay_Data(33).intSori, "##,###,###,##0")
 
         '月間の合計（個数、売上）
-        lblMYyyyMm(mintID + 1).Text = txt年月From.Text
-        lblMKosu(mintID + 1).Text = Format(udtDay_Data(32).intKosu, "###,###,##0")
-        lblMUrkei(mintID + 1).Text = Format(udtDay_Data(32).lngUrkei, "##,###,###,##0")
+        lblMYyyyMm(1).Text = txt年月From.Text
+        lblMKosu(1).Text = Format(udtDay_Data(32).intKosu, "###,###,##0")
+        lblMUrkei(1).Text = Format(udtDay_Data(32).lngUrkei, "##,###,###,##0")
 
         Cnt = 0
 
-        For i = 2 To C_F実行
+        For i = 2 To 12
 
             Cnt += 1
             ' A six-digit year-month number shows as four digits, a slash, then two digits.

@@ -103,10 +103,10 @@ Partial Public Class FrmMT2181_カレンダー
         Dim iCount As Integer
         Dim iYoubi As Integer
         '期間From,To
-        Dim lngStart年月度 As Integer
+        Dim intStart年月度 As Integer
         ' Stripping the slash turns the yyyy/MM text into a yyyyMM integer. CInt throws if the
         ' text is not numeric.
-        lngStart年月度 = CInt(Replace(txt年月From.Text, "/", "", 1))
+        intStart年月度 = CInt(Replace(txt年月From.Text, "/", "", 1))
         '年月範囲を取得
         With mobj共通日付
             .mint期首 = Me.mint期首
@@ -114,8 +114,8 @@ Partial Public Class FrmMT2181_カレンダー
 
             ' Start and end are the same month, so mobj共通日付 works out the date range of one month
             ' from mint期首 and mint締日.
-            .mintStart年月度 = lngStart年月度
-            .mintEnd年月度 = lngStart年月度
+            .mintStart年月度 = intStart年月度
+            .mintEnd年月度 = intStart年月度
 
             .Fnc年月範囲取得()
 
@@ -162,8 +162,7 @@ Partial Public Class FrmMT2181_カレンダー
         Next
 
         '月間売上欄のクリア
-        For i = 1 To C_F実行
-            ' C_F実行 must not exceed 12, the number of monthly labels wired in sub月間売上配列設定.
+        For i = 1 To 12
             lblMYyyyMm(i).Text = ""
             lblMKosu(i).Text = "0"
             lblMUrkei(i).Text = "0"
@@ -245,9 +244,6 @@ Partial Public Class FrmMT2181_カレンダー
     Private Function Fnc天気名称の取得(ByVal dtmDate As Date) As String
         ' txt店舗From is used as the store. It matches the selection only when From equals To, which
         ' the caller checks before calling.
-        Dim w_Str As String
-        w_Str = ""
-
         With gobjEigyo
             .mintKAISYA = gintIni会社
             .mintTENPO = CInt(txt店舗From.Text)
@@ -255,9 +251,8 @@ Partial Public Class FrmMT2181_カレンダー
             ' set just above.
             .mintYMD = CInt(Format(dtmDate, "yyyyMMdd"))
 
-            w_Str = .Fnc日付から天気名称を取得()
+            Return .Fnc日付から天気名称を取得()
         End With
-        Return w_Str
     End Function
 
     Private Sub subZero_Minus_処理()
