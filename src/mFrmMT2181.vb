@@ -880,7 +880,6 @@ Public Class mFrmMT2181
     ''' message and write nothing.
     ''' </summary>
     Private Sub subＣＳＶ書出処理()
-        Dim strCSV_File_Name As String
         Dim intCSV_Write_Status As Integer
         With gobjCommDB
             If .FncGET_MSG(26, 26) = True Then
@@ -903,7 +902,6 @@ Public Class mFrmMT2181
         gobjCommDB.mstrCSV_Write_Filter_Chk = ".CSV"
         gobjCommDB.pfcCSV_Write_Main()
 
-        strCSV_File_Name = gobjCommDB.mstrCSV_Write_File_Name
         intCSV_Write_Status = gobjCommDB.mintCSV_Write_Status
 
         If intCSV_Write_Status = 0 Then
@@ -1158,7 +1156,7 @@ Public Class mFrmMT2181
             ' When no month is entered, the start date in yyyymmdd divided by 100 leaves the day
             ' as a fraction of at most .31. The format rounds that fraction away, leaving year and
             ' month as yyyy/MM.
-            If CInt(Replace(CStr(.txt年月From.Text), "/", "")) = 0 Then
+            If CInt(Replace(.txt年月From.Text, "/", "")) = 0 Then
                 .txt年月From.Text = Format(gintSTART_Date / 100, "0000/00")
             End If
             Select Case int条件
@@ -1191,7 +1189,6 @@ Public Class mFrmMT2181
     ''' before every event.
     ''' </summary>
     Public Sub gFrmプリント範囲_Out(ByVal e As Integer)
-        Dim intI As Integer
         Dim intRtn As Integer = 0
         Dim frmRptPrint As mFrmRptPrint = New mFrmRptPrint()
         Dim frm設定 As FrmMT2181_設定
@@ -1281,16 +1278,14 @@ Public Class mFrmMT2181
         ' nothing is saved and any earlier ScreenImage.bmp stays as it was.
         If clipboardData.GetDataPresent(DataFormats.Bitmap) Then
 
-            Dim getdata As Object = clipboardData.GetData(DataFormats.Bitmap)
             'クリップボードに格納されているデータをBitmapへキャスト
-
-            bmp = CType(getdata, Bitmap)
+            bmp = CType(clipboardData.GetData(DataFormats.Bitmap), Bitmap)
             'Bitmapの保存 (フォーマットはBMP)
             If gobjCommDB.gintSYS_TYPE = 0 Then
                 ' System type 0 saves in the working folder. Otherwise the file goes under
                 ' LOCALUSER\ and the user id, a relative folder that must already exist for Save
                 ' to succeed.
-                bmp.Save("ScreenImage" & ".bmp", Imaging.ImageFormat.Bmp)
+                bmp.Save("ScreenImage.bmp", Imaging.ImageFormat.Bmp)
             Else
                 bmp.Save("LOCALUSER\" & gobjCommDB.gstrUSER_ID & "\ScreenImage.bmp", Imaging.ImageFormat.Bmp)
             End If
@@ -1561,8 +1556,8 @@ Public Class mFrmMT2181
                 Else
                     '処理店舗が選択されてように変更(1997/05/21)
                     .gPara基本(3).blnWhereFlag = True
-                    .gPara基本(3).lngFrom = CLng(gintIni処理店舗)
-                    .gPara基本(3).lngTo = CLng(gintIni処理店舗)
+                    .gPara基本(3).lngFrom = gintIni処理店舗
+                    .gPara基本(3).lngTo = gintIni処理店舗
 
                 End If
 
@@ -1643,7 +1638,6 @@ Public Class mFrmMT2181
     ''' Returns the dialog status; only 0 leads to a PDF.
     ''' </summary>
     Private Function subPDFFile_Out() As Integer
-        Dim strCSV_File_Name As String
         Dim intCSV_Write_Status As Integer
 
         ' The title and file name come from calendar header slot 0 with all spaces removed.
@@ -1655,7 +1649,6 @@ Public Class mFrmMT2181
         gobjCommDB.mstrCSV_Write_Filter_Chk = ".PDF"
         gobjCommDB.pfcCSV_Write_Main()
 
-        strCSV_File_Name = gobjCommDB.mstrCSV_Write_File_Name
         intCSV_Write_Status = gobjCommDB.mintCSV_Write_Status
 
         If intCSV_Write_Status = 0 Then
@@ -1698,9 +1691,8 @@ Public Class mFrmMT2181
         Dim dtmPreBaseDate As DateTime         '前年基本処理日付格納用
         Dim dtmDate As DateTime       '処理日付格納用
         Dim intI As Integer
-        Dim strSoutSortName As String = "DATE"                           'ソート順用
         Dim strSortName As String = "DATE"                           'ソート順用
-        Dim dblVolume As DataView
+        Dim dvwMain As DataView
 
 
         mintStepCo = 1
@@ -1796,8 +1788,8 @@ Public Class mFrmMT2181
 
             ' Customer counts go into the same day rows after the sales figures.
             Call subdtbData_To_dtbMain_Syori_2()
-            dblVolume = gdtbMain.DefaultView
-            dblVolume.Sort = strSortName
+            dvwMain = gdtbMain.DefaultView
+            dvwMain.Sort = strSortName
 
             Call subDatatable_To_配列()
             '前年データの集計
@@ -2031,7 +2023,6 @@ Public Class mFrmMT2181
     ''' </summary>
     Private Sub subDatatable_To_配列_昨年_1()
         Dim drowGCalen As DataRow
-        Dim intI As Integer = 0
 
         With Frmカレンダー
             For Each drowGCalen In gFrm集計明細.gudtOutTable_1.Rows
@@ -2047,7 +2038,6 @@ Public Class mFrmMT2181
 
     Private Sub subDatatable_To_配列_昨年_2()
         Dim drowGCalen As DataRow
-        Dim intI As Integer = 0
 
         With Frmカレンダー
             For Each drowGCalen In gFrm集計明細.gudtOutTable_1.Rows
