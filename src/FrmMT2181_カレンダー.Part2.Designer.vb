@@ -1,7 +1,5 @@
 Partial Public Class FrmMT2181_カレンダー
 
-    Inherits System.Windows.Forms.Form
-
 
 
 

@@ -1,6 +1,4 @@
 Partial Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     '''<summary>
     '''デザイナ サポートに必要なメソッドです。このメソッドの内容を
     '''コード エディタで変更しないでください。

@@ -1,6 +1,4 @@
 Partial Public Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。

@@ -1,6 +1,4 @@
 Partial Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     '''<summary>
     ''' コンポーネント デザイナで必要です。
     '''</summary>

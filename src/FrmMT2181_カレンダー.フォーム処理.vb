@@ -3,8 +3,6 @@ Imports MT2181.ModMT2181_Const
 Imports MT2181.ModMT2181_Main
 
 Partial Public Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents lblMKosu11 As System.Windows.Forms.Label
     Friend WithEvents lblMKosu12 As System.Windows.Forms.Label
     Friend WithEvents lblMKosu5 As System.Windows.Forms.Label

@@ -1,6 +1,4 @@
 Partial Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents lbl年月 As System.Windows.Forms.Label
     Friend WithEvents txt年月From As NnsTextBox.NnsTextBox
     Friend WithEvents lbl店舗 As System.Windows.Forms.Label

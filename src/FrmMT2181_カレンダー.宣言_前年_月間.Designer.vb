@@ -1,6 +1,4 @@
 Partial Public Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents lblKyaku4 As System.Windows.Forms.Label
     Friend WithEvents lblBox4 As System.Windows.Forms.Label
     Friend WithEvents lblYoubi3 As System.Windows.Forms.Label

@@ -1,6 +1,4 @@
 Partial Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents lblDay29 As System.Windows.Forms.Label
     Friend WithEvents lblSori29 As System.Windows.Forms.Label
     Friend WithEvents lblUrkei29 As System.Windows.Forms.Label

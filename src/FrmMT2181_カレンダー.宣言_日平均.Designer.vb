@@ -1,6 +1,4 @@
 Partial Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents lblUrkei13 As System.Windows.Forms.Label
     Friend WithEvents lblKosu13 As System.Windows.Forms.Label
     Friend WithEvents lblKyaku13 As System.Windows.Forms.Label

@@ -1,6 +1,4 @@
 Partial Public Class FrmMT2181_カレンダー
-    Inherits System.Windows.Forms.Form
-
     Public Structure Ddata
         ''' <summary>
         ''' Holds one day's customers, items, sales and gross profit. Only sales is Long.

@@ -2,8 +2,6 @@ Option Explicit On
 
 Partial Public Class FrmMT2181_カレンダー
 
-    Inherits System.Windows.Forms.Form
-
     'Windows フォーム デザイナーで必要です。
 
     Public udtDay_Data(33) As Ddata
